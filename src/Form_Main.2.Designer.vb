@@ -1,0 +1,57 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents reg4 As System.Windows.Forms.TextBox
+    Friend WithEvents reg1 As System.Windows.Forms.TextBox
+    Friend WithEvents reg0 As System.Windows.Forms.TextBox
+    Friend WithEvents reg15 As System.Windows.Forms.TextBox
+    Friend WithEvents reg14 As System.Windows.Forms.TextBox
+    Friend WithEvents reg13 As System.Windows.Forms.TextBox
+    Friend WithEvents reg12 As System.Windows.Forms.TextBox
+    Friend WithEvents reg11 As System.Windows.Forms.TextBox
+    Friend WithEvents Status_Ch1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Status_Global As System.Windows.Forms.TextBox
+    Friend WithEvents Status_Ch4 As System.Windows.Forms.TextBox
+    Friend WithEvents Status_Ch3 As System.Windows.Forms.TextBox
+    Friend WithEvents Status_Ch2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel_RegDetail As System.Windows.Forms.Panel
+    Friend WithEvents Cancel_Ctl_Changes As System.Windows.Forms.Button
+    Friend WithEvents Apply_Ctl_Changes As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Button_LoadDiag As System.Windows.Forms.Button
+    Friend WithEvents Toolbar_File As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeviceSelectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar_Dev_Master As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar_Dev_Slave1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar_Dev_Slave2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Toolbar_Dev_Slave3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MacrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftStartStopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftStartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoftStopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomMacrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewCustomMacroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel_Status As System.Windows.Forms.Panel
+    Friend WithEvents LabelDevStatus As System.Windows.Forms.Label
+    Friend WithEvents Button_HiZ As System.Windows.Forms.Button
+    Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Status_Temp As System.Windows.Forms.TextBox
+    Friend WithEvents Reg_Detail_Frame As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Check_D0 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_D2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_D3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_D1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_D6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_D7 As System.Windows.Forms.CheckBox
+End Class
