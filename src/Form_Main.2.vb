@@ -150,6 +150,58 @@ Partial Public Class Form_Main
         UpdateStatusBar("IncrementTimer")
     End Sub
 
+    Private Sub UpdateDeviceStatus(ByVal ReadStatusRegs As Boolean, ByVal ReadFaultRegs As Boolean)
+        'This Sub fills the Device Status panel from the register boxes. ReadStatusRegs first re-reads
+        'the status and control registers (0x04-0x0F), and ReadFaultRegs also the fault and
+        'diagnostic registers (0x00-0x03), which a reset or a diagnostic run changes
+        Dim Reg(15) As Integer
+        Dim Faults As String = ""
+
+        If ReadStatusRegs Then
+            ReadI2CRegisters(4, 15)
+            If ReadFaultRegs Then ReadI2CRegisters(0, 3)
+        End If
+        For i As Integer = 0 To 15
+            Reg(i) = Val("&H" & Regs_Current(i).Text)
+        Next i
+
+        For Bit As Integer = 0 To 7
+            If ((Reg(0) >> Bit) And 1) = 1 Then Faults = Faults & ", " & RegisterDetailText(0, Bit)
+        Next Bit
+        If Faults = "" Then Status_Global.Text = "No faults" Else Status_Global.Text = Faults.Substring(2)
+
+        If (Reg(0) And 8) <> 0 Then
+            Status_Temp.Text = "Shutdown"
+        ElseIf (Reg(0) And 1) <> 0 Then
+            Status_Temp.Text = "Warning"
+        Else
+            Status_Temp.Text = "OK"
+        End If
+
+        Select Case Reg(10) And 3
+            Case 0 : Status_Fsw.Text = "500kHz"
+            Case 1 : Status_Fsw.Text = "417kHz"
+            Case 2 : Status_Fsw.Text = "357kHz"
+        End Select
+
+        ' A channel shows its first fault, else its first mode. The register and bit of each word
+        ' are those of RegisterDetailText rows 1-7
+        Dim Words() As String = {"Over Current", "DC Offset", "Short to GND", "Short to PVDD", "Shorted Load", "Open Load", "Hi-Z", "Low-Low", "Play", "Mute", "Diag"}
+        For Ch As Integer = 0 To 3
+            Dim DiagReg As Integer = 2 + Ch \ 2
+            Dim DiagBit As Integer = (Ch Mod 2) * 4
+            Dim RegOf() As Integer = {1, 1, DiagReg, DiagReg, DiagReg, DiagReg, 5, 5, 6, 6, 7}
+            Dim BitOf() As Integer = {Ch, Ch + 4, DiagBit, DiagBit + 1, DiagBit + 2, DiagBit + 3, Ch, Ch + 4, Ch, Ch + 4, Ch}
+            Status_Ch(Ch).Text = ""
+            For w As Integer = 0 To Words.Length - 1
+                If ((Reg(RegOf(w)) >> BitOf(w)) And 1) = 1 Then
+                    Status_Ch(Ch).Text = Words(w)
+                    Exit For
+                End If
+            Next w
+        Next Ch
+    End Sub
+
 #End Region
 
 #Region " Read and Write I2C Codes "
