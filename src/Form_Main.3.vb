@@ -402,7 +402,7 @@ Partial Public Class Form_Main
         If s.Length = 4 Then s = s & "0000"
 
         ' Update Check Box Labels and Values
-        For lcv = 0 To s.Length - 1
+        For lcv As Integer = 0 To s.Length - 1
             Reg_Detail(lcv).Text = RegisterDetailText(SelectedReg, lcv)
             ' Only registers 8-13 can be toggled bit by bit. Registers 14/15 are edited through
             ' the DC slider.

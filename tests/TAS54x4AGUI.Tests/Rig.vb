@@ -49,6 +49,11 @@ Friend Class Rig
         IO.File.WriteAllText(BoardPath, String.Join(" ", Fields) & vbLf)
     End Sub
 
+    ''' <summary>The log's reads ("R") or writes ("W") without their comments, as "W 0x0C - 0x10".</summary>
+    Public Function Logged(ByVal Kind As String) As String()
+        Return Log.Split(New String() {vbCrLf}, StringSplitOptions.None).Where(Function(l) l.StartsWith(Kind & " ")).Select(Function(l) l.Substring(0, 13)).ToArray()
+    End Function
+
     Public Function RegBoxes() As String
         Return String.Join(" ", Enumerable.Range(0, 16).Select(Function(i) CType(Form.Controls.Find("reg" & i, True)(0), TextBox).Text))
     End Function
