@@ -576,7 +576,7 @@ Partial Public Class Form_Main
         Else
             lbl_DCUpper.Text = "0x60"
             lbl_DCLower.Text = "0x0C"
-            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text)
+            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text) - &HCS
         End If
     End Sub
 
