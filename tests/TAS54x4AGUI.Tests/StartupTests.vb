@@ -1,3 +1,4 @@
+''' <summary>Start-up, the connection as the status timer sees it, and Help > About.</summary>
 Public Class StartupTests
 
     <Fact>
@@ -17,6 +18,49 @@ Public Class StartupTests
     Public Sub StartWithoutTheBoardReportsNoUsbConnection()
         Using Rig As New Rig()
             Assert.Equal("No USB connection, please check USB cable", Rig.Status)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PullingTheCableIsReportedAndPluggingItBackReReadsTheRegisters()
+        Using Rig As New Rig(Rig.Master)
+            Dim Board As String = IO.File.ReadAllText(Rig.BoardPath)
+            IO.File.Delete(Rig.BoardPath)
+            Rig.Tick()
+            Assert.Equal("No USB connection, please check USB cable", Rig.Status)
+
+            IO.File.WriteAllText(Rig.BoardPath, Board)
+            Rig.SetRegs(9, "3C")
+            Rig.Tick()
+            Assert.Equal("3C", Rig.Form.reg9.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AStatusBarMessageClearsOnTheFifthTick()
+        Using Rig As New Rig(Rig.Master)
+            Rig.Form.reg9.Text = "G1"
+            Rig.Raise(Rig.Form.reg9, "OnLeave", EventArgs.Empty)
+            For i As Integer = 1 To 4
+                Rig.Tick()
+            Next
+            Assert.StartsWith("Error", Rig.Status)
+            Rig.Tick()
+            Assert.Equal("", Rig.Status)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensHelpAndClosingItGivesTheMainWindowBack()
+        Using Rig As New Rig(Rig.Master)
+            Rig.Form.ToolbarAbout.PerformClick()
+            Dim Help As TAS54x4A_GUI.Form_Help = TAS54x4A_GUI.My.MyProject.Forms.Form_Help
+            Assert.True(Help.Visible)
+            Assert.False(Rig.Form.Enabled)
+
+            Help.Button_OK.PerformClick()
+            Assert.False(Help.Visible)
+            Assert.True(Rig.Form.Enabled)
         End Using
     End Sub
 
