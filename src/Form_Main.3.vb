@@ -12,6 +12,7 @@ Partial Public Class Form_Main
         ' Unmute all Chs
         Dim Value As Byte
         Dim EnhancedTurnOnStepCount As Integer = 0
+        Static EnhancedTurnOnTries As Integer
 
         LogI2CTitle("PLAY ALL")
 
@@ -24,13 +25,26 @@ Partial Public Class Form_Main
             I2cWriteByte(12, 16, "' Enable Switching")
 
             ' Polls register 6 with no delay between reads and stops after 10 reads if 0xF0 is
-            ' never seen.
+            ' never seen. Then the whole sequence is tried again, 10 tries in all, and after the
+            ' last the channels stay muted.
             Do
                 I2cReadByte(6, True, "' Wait Mute State")
                 EnhancedTurnOnStepCount = EnhancedTurnOnStepCount + 1
             Loop Until I2C_Data(0) = &HF0S Or EnhancedTurnOnStepCount = 10
 
-            If EnhancedTurnOnStepCount = 10 Then Button_Play_Click(sender, e)
+            If I2C_Data(0) <> &HF0S Then
+                EnhancedTurnOnTries = EnhancedTurnOnTries + 1
+                If EnhancedTurnOnTries < 10 Then
+                    Button_Play_Click(sender, e)
+                Else
+                    UpdateStatusBar("Error - Enhanced Turn-On: register 0x06 never read 0xF0, the channels stay muted")
+                    LogI2CTitle("")
+                    UpdateDeviceStatus(True, False)
+                End If
+                ' Cleared once the tries are over, so that the next click starts at the first try.
+                EnhancedTurnOnTries = 0
+                Exit Sub
+            End If
         End If
 
         ' Only set certain channels to be on when Play All is called
@@ -271,6 +285,7 @@ Partial Public Class Form_Main
 
     Private Sub Toolbar_PlayStereo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toolbar_PlayStereo.Click
         Dim Value As Byte = 12
+        Dim EnhancedTurnOnStepCount As Integer = 0
 
         LogI2CTitle("PLAY STEREO")
 
@@ -280,9 +295,18 @@ Partial Public Class Form_Main
             ' If EnhancedTurnOn option is selected from Toolbar->Options, a much lower DC current is used to enabled switching then return to normal GVDD op current
             I2cWriteByte(12, 16, "' Enable Switching")
 
+            ' At most 100 reads, as many as Play All's 10 tries of 10
             Do
                 I2cReadByte(6, True, "' Wait Mute State")
-            Loop Until I2C_Data(0) = &HF0S
+                EnhancedTurnOnStepCount = EnhancedTurnOnStepCount + 1
+            Loop Until I2C_Data(0) = &HF0S Or EnhancedTurnOnStepCount = 100
+
+            If I2C_Data(0) <> &HF0S Then
+                UpdateStatusBar("Error - Enhanced Turn-On: register 0x06 never read 0xF0, the channels stay muted")
+                LogI2CTitle("")
+                UpdateDeviceStatus(True, False)
+                Exit Sub
+            End If
         End If
 
         ' Only play Right/Left Chs on Play Stereo button

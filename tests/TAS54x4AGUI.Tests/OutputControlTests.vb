@@ -24,6 +24,21 @@ Public Class OutputControlTests
     End Sub
 
     <Fact>
+    Public Sub EnhancedTurnOnStopsMutedWhenTheMuteStateNeverComes()
+        Using Rig As New Rig(Rig.Master)
+            Rig.Form.ToolbarEnhancedTurnOn.PerformClick()
+            For Each Play In {Rig.Form.Toolbar_PlayAll, Rig.Form.Toolbar_PlayStereo}
+                Rig.Form.Text_I2C.Text = ""
+                Play.PerformClick()
+                Assert.Equal("W 0x0C - 0x10", Rig.Logged("W").Last())
+                Assert.Equal("10", Rig.Form.reg12.Text)
+                Assert.StartsWith("Error - Enhanced Turn-On", Rig.Status)
+                Assert.Equal(100, Rig.Logged("R").Length)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PlayStereoUnmutesTheStereoPairOnly()
         Using Rig As New Rig("6C 00 00 01 00 00 0F 00 00 AA 00 01 40 1F 0F 8E 36")
             Rig.Form.Toolbar_PlayStereo.PerformClick()
