@@ -121,6 +121,31 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Public Sub DcDetectTakesAPvddWithADecimalCommaUnderACommaLocale()
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using Rig As New Rig(Rig.Master)
+                Rig.Click(Rig.Form.reg14)
+                Assert.Equal({"6,8", "0,7"}, {Rig.Form.TextBox_DCVoltage.Text, Rig.Form.TextBox_DCError.Text})
+
+                Rig.Form.TextBox_DCDetectPVDD.Text = "20,5"
+                Dim e As New CancelEventArgs
+                Rig.Raise(Rig.Form.TextBox_DCDetectPVDD, "OnValidating", e)
+                Assert.False(e.Cancel)
+                Rig.Raise(Rig.Form.TextBox_DCDetectPVDD, "OnValidated", EventArgs.Empty)
+                Assert.Equal({"9,7", "0,8"}, {Rig.Form.TextBox_DCVoltage.Text, Rig.Form.TextBox_DCError.Text})
+
+                Rig.Form.TextBox_DCDetectPVDD.Text = "22,5"
+                Rig.Raise(Rig.Form.TextBox_DCDetectPVDD, "OnValidating", e)
+                Assert.True(e.Cancel)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DcDetectSliderForRegister0x0FTakesOffItsOffset()
         Using Rig As New Rig("6C 00 00 00 00 00 0F 00 00 AA 00 01 40 1F 0F 8E 60")
             Rig.Click(Rig.Form.reg15)
