@@ -563,11 +563,11 @@ Partial Public Class Form_Main
             ' slider 0 at 12 V gives 0.0704 × 12 = 0.8448, shown as "0.8", and error 0.0439 × 12 -
             ' 0.1609 = 0.3659, shown as "0.4".
             If TrackBar_DCDetect.Value < 34 Then
-                TextBox_DCVoltage.Text = CStr((0.00753 * TrackBar_DCDetect.Value + 0.0704) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")))
-                TextBox_DCError.Text = CStr((0.0439) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")) - 0.1609)
+                TextBox_DCVoltage.Text = CStr((0.00753 * TrackBar_DCDetect.Value + 0.0704) * DCDetectPVDD())
+                TextBox_DCError.Text = CStr((0.0439) * DCDetectPVDD() - 0.1609)
             Else
-                TextBox_DCVoltage.Text = CStr((0.00977 * (TrackBar_DCDetect.Value - 34) + 0.4136) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")))
-                TextBox_DCError.Text = CStr((0.0244) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")) + 0.3222)
+                TextBox_DCVoltage.Text = CStr((0.00977 * (TrackBar_DCDetect.Value - 34) + 0.4136) * DCDetectPVDD())
+                TextBox_DCError.Text = CStr((0.0244) * DCDetectPVDD() + 0.3222)
             End If
 
             ' An empty PVDD gives Val = 0, so the voltage shows "0.0".
@@ -578,9 +578,9 @@ Partial Public Class Form_Main
             TextBox_DCError.Text = CStr(1)
 
             If TrackBar_DCDetect.Value < 56 Then
-                TextBox_DCVoltage.Text = CStr((0.00955 * TrackBar_DCDetect.Value - 0.95899) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")))
+                TextBox_DCVoltage.Text = CStr((0.00955 * TrackBar_DCDetect.Value - 0.95899) * DCDetectPVDD())
             Else
-                TextBox_DCVoltage.Text = CStr((0.00824 * (TrackBar_DCDetect.Value - 56) - 0.34624) * Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")))
+                TextBox_DCVoltage.Text = CStr((0.00824 * (TrackBar_DCDetect.Value - 56) - 0.34624) * DCDetectPVDD())
             End If
 
             TextBox_DCVoltage.Text = Format(CDbl(TextBox_DCVoltage.Text), "#0.0")
@@ -589,6 +589,11 @@ Partial Public Class Form_Main
         End If
 
     End Sub
+
+    Private Function DCDetectPVDD() As Double
+        ' The PVDD check accepts "," as well as "." for the decimal point, and Val reads only "."
+        Return Val(TextBox_DCDetectPVDD.Text.Replace(",", "."))
+    End Function
 
     Public Sub SetupDCSlider()
         If SelectedReg = 14 Then
@@ -628,7 +633,7 @@ Partial Public Class Form_Main
         Next lcv
 
         ' If first test passed, test for voltage range
-        If (Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")) < 8 Or Val(TextBox_DCDetectPVDD.Text.Replace(",", ".")) > 22) Or DecimalCount > 1 Then
+        If (DCDetectPVDD() < 8 Or DCDetectPVDD() > 22) Or DecimalCount > 1 Then
             e.Cancel = True
             UpdateStatusBar("Error - DC Detect PVDD must be 8V to 22V")
         End If
