@@ -160,15 +160,13 @@ Partial Public Class Form_Main
     Private Sub Toolbar_Device_Select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarMaster.Click, ToolbarSlave1.Click, ToolbarSlave2.Click, ToolbarSlave3.Click
         ' Uncheck the previous one
         Select Case DevAddr
-            ' These literals have to match the I2C_DevAddr_* values. Otherwise the previously
-            ' selected menu item is never unchecked.
-            Case 108
+            Case I2C_DevAddr_Master
                 ToolbarMaster.Checked = False
-            Case 109
+            Case I2C_DevAddr_Slave1
                 ToolbarSlave1.Checked = False
-            Case 110
+            Case I2C_DevAddr_Slave2
                 ToolbarSlave2.Checked = False
-            Case 111
+            Case I2C_DevAddr_Slave3
                 ToolbarSlave3.Checked = False
         End Select
 

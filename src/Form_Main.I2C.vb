@@ -65,7 +65,7 @@ Partial Public Class Form_Main
         ' i.e., they ignore any changes induced in initilization
 
 
-        Regs_Current = CType(ControlArrayUtils.ControlArray(Panel_RegOverview, "reg", 16, 0), System.Windows.Forms.TextBox())
+        Regs_Current = CType(ControlArrayUtils.ControlArray(Panel_RegOverview, "reg", NumRegisters, 0), System.Windows.Forms.TextBox())
         Reg_Detail = CType(ControlArrayUtils.ControlArray(Panel_RegDetail, "Check_D", 8, 0), System.Windows.Forms.CheckBox())
         Status_Ch = CType(ControlArrayUtils.ControlArray(Panel_Status, "Status_Ch", 4, 1), System.Windows.Forms.TextBox())
 
@@ -222,7 +222,7 @@ Partial Public Class Form_Main
             Dim Result As String = ""
             ' Every transfer goes through the one-byte shared buffer I2C_Data. LogI2CEvent prints
             ' I2C_Data(0), so it must run before any other transfer overwrites it.
-            Result = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, 1, I2C_Data)
+            Result = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, OneByte, I2C_Data)
             ' Only the exact string "success" counts as a successful read.
             If (Result = "success") Then
                 I2cReadByte = True
@@ -252,7 +252,7 @@ Partial Public Class Form_Main
             ' written.
             I2C_Data(0) = Value
             Dim Result As String = ""
-            Result = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, 1, I2C_Data)
+            Result = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, OneByte, I2C_Data)
             ' A write tagged exactly "' Device Reset" counts as a success even when the adapter
             ' does not report "success". Callers depend on that tag text matching exactly.
             If (Result = "success") Or (I2C_Comment = "' Device Reset") Then

@@ -603,7 +603,7 @@ Partial Class Form_Main
         Me.Group_StatusRegs.Controls.Add(Me.lbl_reg6)
         Me.Group_StatusRegs.Controls.Add(Me.lbl_reg5)
         Me.Group_StatusRegs.Controls.Add(Me.lbl_reg4)
-        Me.Group_StatusRegs.Location = New System.Drawing.Point(5, I2C_DevAddr_Slave2)
+        Me.Group_StatusRegs.Location = New System.Drawing.Point(5, 110)
         Me.Group_StatusRegs.Name = "Group_StatusRegs"
         Me.Group_StatusRegs.Size = New System.Drawing.Size(114, 79)
         Me.Group_StatusRegs.TabIndex = 19
@@ -845,7 +845,7 @@ Partial Class Form_Main
         Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label32.Location = New System.Drawing.Point(24, 3)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(I2C_DevAddr_Master, 16)
+        Me.Label32.Size = New System.Drawing.Size(108, 16)
         Me.Label32.TabIndex = 8
         Me.Label32.Text = "Basic Controls"
         '

@@ -178,7 +178,7 @@ Partial Public Class Form_Main
     'Number of register is the same for all subsystems
     Const NumRegisters As Integer = 16
     ''' <summary>
-    ''' This matches the Byte type of DevAddr and of the I2C_Data elements.
+    ''' The number of bytes that each I2C read and write moves, the size of I2C_Data.
     ''' </summary>
     Const OneByte As Integer = 1
     'Device identification values
