@@ -30,9 +30,9 @@ Partial Public Class Form_Main
             Do
                 I2cReadByte(6, True, "' Wait Mute State")
                 EnhancedTurnOnStepCount = EnhancedTurnOnStepCount + 1
-            Loop Until I2C_Data(0) = &HF0S Or EnhancedTurnOnStepCount = 10
+            Loop Until I2C_Data(0) = &HF0 Or EnhancedTurnOnStepCount = 10
 
-            If I2C_Data(0) <> &HF0S Then
+            If I2C_Data(0) <> &HF0 Then
                 EnhancedTurnOnTries = EnhancedTurnOnTries + 1
                 If EnhancedTurnOnTries < 10 Then
                     Button_Play_Click(sender, e)
@@ -53,9 +53,7 @@ Partial Public Class Form_Main
         If reg2.Text.Substring(0, 1) <> "0" Then Value = Value + 2 ' Mute R
         If reg2.Text.Substring(1, 1) <> "0" Then Value = Value + 1 ' Mute L
 
-        ' The Hex/CByte round trip gives back the same number, for example 10 becomes "&HA" and
-        ' then 10 again.
-        I2cWriteByte(12, CByte("&H" & Hex(Value)), "' Un-Mute")
+        I2cWriteByte(12, Value, "' Un-Mute")
 
         LogI2CTitle("")
         UpdateDeviceStatus(True, False)
@@ -90,7 +88,7 @@ Partial Public Class Form_Main
         ' The order is mute, then low-low on, then Hi-Z. Load Diagnostics repeats these same three
         ' writes.
         I2cWriteByte(12, 16, "' Mute all Chs")
-        I2cWriteByte(13, &HFS, "' Enable Low-Low")
+        I2cWriteByte(13, &HF, "' Enable Low-Low")
         ' 31 is 0x1F, the mute bit 0x10 plus the four low bits.
         I2cWriteByte(12, 31, "' Enable Hi-Z")
 
@@ -107,7 +105,7 @@ Partial Public Class Form_Main
         ' writes are skipped.
         If I2C_Data(0) <> 15 Then  ' Only mute the device and then enable HiZ if the device is currently not in HiZ
             I2cWriteByte(12, 16, "' Mute all Chs")
-            I2cWriteByte(13, &HFS, "' Enable Low-Low")
+            I2cWriteByte(13, &HF, "' Enable Low-Low")
             I2cWriteByte(12, 31, "' Enable Hi-Z")
         End If
 
@@ -183,7 +181,7 @@ Partial Public Class Form_Main
         End Select
 
         ' Update Device Status label to include current device
-        LabelDevStatus.Text = "Device Status - " & sender.name.ToString.Substring(7, sender.name.ToString.Length - 7)
+        LabelDevStatus.Text = "Device Status - " & sender.name.Substring(7)
 
         ' Rereads all 16 registers (0x00-0x0F) from the newly selected device.
         ReadI2CRegisters(0, &HF, False)
@@ -297,9 +295,9 @@ Partial Public Class Form_Main
             Do
                 I2cReadByte(6, True, "' Wait Mute State")
                 EnhancedTurnOnStepCount = EnhancedTurnOnStepCount + 1
-            Loop Until I2C_Data(0) = &HF0S Or EnhancedTurnOnStepCount = 100
+            Loop Until I2C_Data(0) = &HF0 Or EnhancedTurnOnStepCount = 100
 
-            If I2C_Data(0) <> &HF0S Then
+            If I2C_Data(0) <> &HF0 Then
                 UpdateStatusBar("Error - Enhanced Turn-On: register 0x06 never read 0xF0, the channels stay muted")
                 LogI2CTitle("")
                 UpdateDeviceStatus(True, False)
@@ -311,7 +309,7 @@ Partial Public Class Form_Main
         If reg2.Text.Substring(0, 1) <> "0" Then Value = Value + 2 ' Mute R
         If reg2.Text.Substring(1, 1) <> "0" Then Value = Value + 1 ' Mute L
 
-        I2cWriteByte(12, CByte("&H" & Hex(Value)), "' Un-Mute")
+        I2cWriteByte(12, Value, "' Un-Mute")
 
         LogI2CTitle("")
         UpdateDeviceStatus(True, False)
@@ -335,7 +333,7 @@ Partial Public Class Form_Main
 
     Private Function ValidateControlRegister(ByVal sender As System.Object, ByVal e As System.EventArgs) As Boolean
         ' Returns False until Initialized is set. Exactly two hex characters are required.
-        If Initialized And sender.text.ToString.Length = 2 AndAlso StringIsHex(sender.text) Then
+        If Initialized And sender.text.Length = 2 AndAlso StringIsHex(sender.text) Then
             ' Need to check for two characters first because the test_Hex function seems to treat a NULL value as valid hex
             Return True
         Else
@@ -356,7 +354,7 @@ Partial Public Class Form_Main
             RegisterOverview_MouseClick(sender, E1)
             ' Only a full two-character entry goes through validation. Shorter text disables
             ' Apply/Cancel.
-            If sender.text.ToString.Length = 2 Then
+            If sender.text.Length = 2 Then
                 ControlRegisterOverview_Leave(sender, e)
             Else
                 Apply_Ctl_Changes.Enabled = False
@@ -373,9 +371,9 @@ Partial Public Class Form_Main
         ' "reg10" has fewer than 6 characters, so the number starts at index 3. "lbl_reg10" starts
         ' at index 7.
         If sender.name.length < 6 Then
-            SelectedReg = Val(sender.name.ToString.Substring(3))
+            SelectedReg = Val(sender.name.Substring(3))
         Else
-            SelectedReg = Val(sender.name.ToString.Substring(7))
+            SelectedReg = Val(sender.name.Substring(7))
         End If
 
         Group_DCDetect.Visible = False
@@ -545,9 +543,9 @@ Partial Public Class Form_Main
         If SelectedReg = 14 Then
             ' Slider 0 maps to 0x66. Adding 0x66 always gives two hex digits, so no padding is
             ' needed here.
-            Regs_Current(SelectedReg).Text = Hex(TrackBar_DCDetect.Value + &H66S)
+            Regs_Current(SelectedReg).Text = Hex(TrackBar_DCDetect.Value + &H66)
         Else
-            Regs_Current(SelectedReg).Text = Hex(TrackBar_DCDetect.Value + &HCS)
+            Regs_Current(SelectedReg).Text = Hex(TrackBar_DCDetect.Value + &HC)
             ' Hex gives one digit when Value + 0x0C is below 16, so "0" is added in front.
             If Regs_Current(SelectedReg).Text.Length = 1 Then Regs_Current(SelectedReg).Text = "0" & Regs_Current(SelectedReg).Text
         End If
@@ -573,7 +571,7 @@ Partial Public Class Form_Main
             TextBox_DCError.Text = Format(CDbl(TextBox_DCError.Text), "0.0")
         Else
             ' For register 15 the error is always 1, and the voltage formula breaks at slider 56.
-            TextBox_DCError.Text = CStr(1)
+            TextBox_DCError.Text = "1"
 
             If TrackBar_DCDetect.Value < 56 Then
                 TextBox_DCVoltage.Text = CStr((0.00955 * TrackBar_DCDetect.Value - 0.95899) * DCDetectPVDD())
@@ -599,11 +597,11 @@ Partial Public Class Form_Main
             lbl_DCLower.Text = "0x66"
             ' Register 0x66 maps to 0 and 0xBA maps to 84. Setting TrackBar.Value outside
             ' Minimum..Maximum throws an exception, so the register text must map into that range.
-            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text) - &H66S
+            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text) - &H66
         Else
             lbl_DCUpper.Text = "0x60"
             lbl_DCLower.Text = "0x0C"
-            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text) - &HCS
+            TrackBar_DCDetect.Value = Val("&H" & Regs_Current(SelectedReg).Text) - &HC
         End If
     End Sub
 
@@ -620,7 +618,7 @@ Partial Public Class Form_Main
         For lcv = 0 To TextBox_DCDetectPVDD.Text.Length - 1
             s = TextBox_DCDetectPVDD.Text.Substring(lcv, 1)
             ' Only digits, ',' and '.' are accepted. More than one separator is rejected below.
-            If s >= CStr(0) AndAlso s <= CStr(9) Then
+            If s >= "0" AndAlso s <= "9" Then
                 ' Do Nothing
             ElseIf s = "," OrElse s = "." Then
                 DecimalCount = DecimalCount + 1

@@ -52,7 +52,7 @@ Partial Public Class Form_Main
         Return HexString
     End Function
 
-    Private Function StringIsHex(ByVal inputstring As String) As Integer
+    Private Function StringIsHex(ByVal inputstring As String) As Boolean
         ' Returns true if every character in the string input is a hexadecimal value
 
         ' return false if null string

@@ -219,10 +219,9 @@ Partial Public Class Form_Main
 
     Private Function I2cReadByte(ByVal SubAddr As Integer, Optional ByVal UpdateI2CLog As Boolean = True, Optional ByVal I2C_Comment As String = "") As Boolean
         If (USB_Connected = True) Then
-            Dim Result As String = ""
             ' Every transfer goes through the one-byte shared buffer I2C_Data. LogI2CEvent prints
             ' I2C_Data(0), so it must run before any other transfer overwrites it.
-            Result = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, OneByte, I2C_Data)
+            Dim Result As String = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, OneByte, I2C_Data)
             ' Only the exact string "success" counts as a successful read.
             If (Result = "success") Then
                 I2cReadByte = True
@@ -251,8 +250,7 @@ Partial Public Class Form_Main
             ' The value is staged in the shared buffer so that LogI2CEvent logs the byte just
             ' written.
             I2C_Data(0) = Value
-            Dim Result As String = ""
-            Result = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, OneByte, I2C_Data)
+            Dim Result As String = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, OneByte, I2C_Data)
             ' A write tagged exactly "' Device Reset" counts as a success even when the adapter
             ' does not report "success". Callers depend on that tag text matching exactly.
             If (Result = "success") Or (I2C_Comment = "' Device Reset") Then
